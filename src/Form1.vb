@@ -5,7 +5,7 @@ Partial Public Class Form1
     ''' Verse counts, one per cmbSoura item and in the same order; cmbSoura's SelectedIndex picks
     ''' the entry, which sets the highest verse listed.
     ''' </summary>
-    Dim s() As String = {"7", "286", "200", "176", "120", "165", "206", "75", "129", "109", _
+    Dim AyaCounts() As String = {"7", "286", "200", "176", "120", "165", "206", "75", "129", "109", _
     "123", "111", "43", "52", "99", "128", "111", "110", "98", "135", "112", "78", "118", _
     "64", "77", "227", "93", "88", "69", "60", "34", "30", "73", "54", "45", "83", "182", _
     "88", "75", "85", "54", "53", "89", "59", "37", "35", "38", "29", "18", "45", "60", _
@@ -38,7 +38,7 @@ Partial Public Class Form1
 	Private Sub cmbSoura_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbSoura.SelectedIndexChanged
 		cmbAya.Items.Clear()
 		Dim x As Integer
-		For x = 1 To CInt(s(cmbSoura.SelectedIndex))
+		For x = 1 To CInt(AyaCounts(cmbSoura.SelectedIndex))
 			cmbAya.Items.Add(x.ToString)
 		Next
 		' Verse 1 is selected so cmbAya.Text always holds a number.
